@@ -1,0 +1,24 @@
+Public Class frmAllerHelligste
+    Private Sub btnAvslutt_Click(sender As Object, e As EventArgs) Handles btnAvslutt.Click
+        ' Knappen som gjør at buttonen avslutter   
+        Dim i As Integer
+        i = MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+
+        ' Dersom bruker ønsker å avslutte
+        If i = DialogResult.Yes Then
+            ' Exits the whole app, including any hidden windows.
+            Application.Exit()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Hiding rather than closing ends the modal ShowDialog and keeps the shared instance reusable.
+    ''' </summary>
+    Private Sub btnTilbake_Click(sender As Object, e As EventArgs) Handles btnTilbake.Click
+        ' Dette er for å komme tilbake til NyttPassord vinduet
+        ' Gjør at alle feltene som tidligere var skrevet inn, blir slettet
+        AllerHelligsteVindu.Hide()
+        frmNyttPassord.txtNyttBrukernavn.Text = ""
+        frmNyttPassord.txtNyttPassord.Text = ""
+    End Sub
+End Class

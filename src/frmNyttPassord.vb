@@ -1,0 +1,38 @@
+Public Class frmNyttPassord
+    Private Sub btnTilbake_Click(sender As Object, e As EventArgs) Handles btnTilbake.Click
+        ' Om knappen tilbake trykkes
+        ' Gå tilbake til NyttPassord vindu. Selve programmet
+        ' Og gjør alle felter tomme (Setter feltene til )
+        NyttPassordVindu.Hide()
+        Form1.txtBrukernavn.Text = ""
+        Form1.txtPassord.Text = ""
+    End Sub
+
+    Private Sub btnLoggInn_Click(sender As Object, e As EventArgs) Handles btnLoggInn.Click
+        ' Nothing compares equal to an empty string, so unset stored values match empty fields.
+        If txtNyttBrukernavn.Text = Brukernavn And txtNyttPassord.Text = Passord Then
+            ' Du er nå på hei siden :)
+            MsgBox("Du er nå på vei inn i det aller helligste", 64, "Gratulerer")
+            ' Åpne Aller Helligste vinduet
+            AllerHelligsteVindu.ShowDialog()
+
+        Else
+            ' A wrong entry clears both fields so the next try starts empty.
+            MsgBox("Feil Brukernavn eller Passord", 16, "Feil")
+            txtNyttBrukernavn.Text = ""
+            txtNyttPassord.Text = ""
+        End If
+    End Sub
+
+    Private Sub btnAvslutt_Click(sender As Object, e As EventArgs) Handles btnAvslutt.Click
+        ' Knappen som gjør at buttonen avslutter   
+        Dim i As Integer
+        ' The DialogResult is stored as an Integer; only Yes exits.
+        i = MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+
+        ' Dersom bruker ønsker å avslutte
+        If i = DialogResult.Yes Then
+            Application.Exit()
+        End If
+    End Sub
+End Class
