@@ -12,13 +12,13 @@ Public Class frmAllerHelligste
     End Sub
 
     ''' <summary>
-    ''' Hiding rather than closing ends the modal ShowDialog and keeps the shared instance reusable.
+    ''' Setting DialogResult ends the modal ShowDialog, enables the login window again and keeps the shared instance reusable.
     ''' </summary>
     Private Sub btnTilbake_Click(sender As Object, e As EventArgs) Handles btnTilbake.Click
         ' Dette er for å komme tilbake til NyttPassord vinduet
         ' Gjør at alle feltene som tidligere var skrevet inn, blir slettet
-        AllerHelligsteVindu.Hide()
-        frmNyttPassord.txtNyttBrukernavn.Text = ""
-        frmNyttPassord.txtNyttPassord.Text = ""
+        AllerHelligsteVindu.DialogResult = DialogResult.Cancel
+        NyttPassordVindu.txtNyttBrukernavn.Text = ""
+        NyttPassordVindu.txtNyttPassord.Text = ""
     End Sub
 End Class

@@ -3,7 +3,7 @@ Public Class frmNyttPassord
         ' Om knappen tilbake trykkes
         ' Gå tilbake til NyttPassord vindu. Selve programmet
         ' Og gjør alle felter tomme (Setter feltene til )
-        NyttPassordVindu.Hide()
+        NyttPassordVindu.DialogResult = DialogResult.Cancel
         Form1.txtBrukernavn.Text = ""
         Form1.txtPassord.Text = ""
     End Sub
