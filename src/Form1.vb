@@ -8,9 +8,13 @@ Public Class Form1
         Dim Svar As Decimal = 44.45D
 
 
-        ' Each comparison converts the text to Decimal using the current culture. Text that is not
-        ' a number throws, and the decimal separator follows the machine's settings.
-        If txtQuestion1.Text = Svar Then
+        ' Each comparison converts the text to a number using the current culture, so the decimal
+        ' separator follows the machine's settings. Text that is not a number counts as a wrong answer.
+        If Not IsNumeric(txtQuestion1.Text) Then
+
+            MsgBox("Det var feil", MsgBoxStyle.Critical, "Feil")
+
+        ElseIf txtQuestion1.Text = Svar Then
 
 
             MsgBox("Det var rett svar", MsgBoxStyle.Information, "Gratulerer")

@@ -95,14 +95,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Question1_TellsRightTooLowAndTooHigh()
+    Public Sub Question1_TellsRightTooLowTooHighAndWrongForNoNumber()
         Run(Sub()
-                For Each svar In {CStr(44.45D), "44", "45"}
+                For Each svar In {CStr(44.45D), "44", "45", ""}
                     MainWindow.txtQuestion1.Text = svar
                     MainWindow.btnQuestion1.PerformClick()
                 Next
-            End Sub, Answer("Gratulerer", DialogResult.OK), Answer("Feil", DialogResult.OK), Answer("Feil", DialogResult.OK))
-        Assert.Equal({"Gratulerer: Det var rett svar", "Feil: Svaret er for lavt", "Feil: Svaret er for høyt"}, Seen)
+            End Sub, Answer("Gratulerer", DialogResult.OK), Answer("Feil", DialogResult.OK), Answer("Feil", DialogResult.OK), Answer("Feil", DialogResult.OK))
+        Assert.Equal({"Gratulerer: Det var rett svar", "Feil: Svaret er for lavt", "Feil: Svaret er for høyt", "Feil: Det var feil"}, Seen)
     End Sub
 
     <Fact>
