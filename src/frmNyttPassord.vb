@@ -9,8 +9,8 @@ Public Class frmNyttPassord
     End Sub
 
     Private Sub btnLoggInn_Click(sender As Object, e As EventArgs) Handles btnLoggInn.Click
-        ' Nothing compares equal to an empty string, so unset stored values match empty fields.
-        If txtNyttBrukernavn.Text = Brukernavn And txtNyttPassord.Text = Passord Then
+        ' String.Equals keeps Nothing apart from an empty string, so empty fields don't match before a user is made.
+        If String.Equals(txtNyttBrukernavn.Text, Brukernavn) And String.Equals(txtNyttPassord.Text, Passord) Then
             ' Du er nå på hei siden :)
             MsgBox("Du er nå på vei inn i det aller helligste", 64, "Gratulerer")
             ' Åpne Aller Helligste vinduet

@@ -128,14 +128,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub LogIn_WrongPasswordClearsTheFieldsAndTheStoredOneOpensAllerHelligste()
+    Public Sub LogIn_EmptyBeforeAUserAndAWrongPasswordAreRefusedAndTheStoredOneOpensAllerHelligste()
         Run(Sub()
+                Brukernavn = Nothing
+                Passord = Nothing
+                MainWindow.btnLoggInn.PerformClick()
                 MakeUser()
                 MainWindow.btnLoggInn.PerformClick()
             End Sub,
+            [On]("Logg Inn", Sub() NyttPassordVindu.btnLoggInn.PerformClick()), Answer("Feil", DialogResult.OK), Answer("Logg Inn", DialogResult.Cancel),
             LogIn("feil"), Answer("Feil", DialogResult.OK), LogIn("hemmelig"), Answer("Gratulerer", DialogResult.OK),
             Answer("Aller Helligste", DialogResult.Cancel), Answer("Logg Inn", DialogResult.Cancel))
-        Assert.Equal({"Logg Inn: /", "Feil: Feil Brukernavn eller Passord", "Logg Inn: /", Welcome, "Aller Helligste", "Logg Inn: ola/hemmelig"}, Seen)
+        Assert.Equal({"Logg Inn: /", "Feil: Feil Brukernavn eller Passord", "Logg Inn: /",
+                      "Logg Inn: /", "Feil: Feil Brukernavn eller Passord", "Logg Inn: /", Welcome, "Aller Helligste", "Logg Inn: ola/hemmelig"}, Seen)
     End Sub
 
     <Fact>
