@@ -12,13 +12,13 @@ Public Class frmNyttPassord
         ' String.Equals keeps Nothing apart from an empty string, so empty fields don't match before a user is made.
         If String.Equals(txtNyttBrukernavn.Text, Brukernavn) And String.Equals(txtNyttPassord.Text, Passord) Then
             ' Du er nå på hei siden :)
-            MsgBox("Du er nå på vei inn i det aller helligste", 64, "Gratulerer")
+            MsgBox("Du er nå på vei inn i det aller helligste", MsgBoxStyle.Information, "Gratulerer")
             ' Åpne Aller Helligste vinduet
             AllerHelligsteVindu.ShowDialog()
 
         Else
             ' A wrong entry clears both fields so the next try starts empty.
-            MsgBox("Feil Brukernavn eller Passord", 16, "Feil")
+            MsgBox("Feil Brukernavn eller Passord", MsgBoxStyle.Critical, "Feil")
             txtNyttBrukernavn.Text = ""
             txtNyttPassord.Text = ""
         End If
