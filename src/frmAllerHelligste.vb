@@ -1,11 +1,8 @@
 Public Class frmAllerHelligste
     Private Sub btnAvslutt_Click(sender As Object, e As EventArgs) Handles btnAvslutt.Click
         ' Knappen som gjør at buttonen avslutter   
-        Dim i As Integer
-        i = MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-
         ' Dersom bruker ønsker å avslutte
-        If i = DialogResult.Yes Then
+        If MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Exits the whole app, including any hidden windows.
             Application.Exit()
         End If

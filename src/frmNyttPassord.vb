@@ -26,12 +26,8 @@ Public Class frmNyttPassord
 
     Private Sub btnAvslutt_Click(sender As Object, e As EventArgs) Handles btnAvslutt.Click
         ' Knappen som gjør at buttonen avslutter   
-        Dim i As Integer
-        ' The DialogResult is stored as an Integer; only Yes exits.
-        i = MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-
         ' Dersom bruker ønsker å avslutte
-        If i = DialogResult.Yes Then
+        If MessageBox.Show("Ønsker du å avslutte?", "Opplysning", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Application.Exit()
         End If
     End Sub
