@@ -4,7 +4,7 @@ Module Module1
     Public Brukernavn As String
     Public Passord As String
 
-    ' Deklarerer FormName som ett Form objekt
+    ' Deklarerer vinduene som Form objekter
     Public NyttPassordVindu As New frmNyttPassord
     Public AllerHelligsteVindu As New frmAllerHelligste
 

@@ -2,7 +2,7 @@ Public Class frmNyttPassord
     Private Sub btnTilbake_Click(sender As Object, e As EventArgs) Handles btnTilbake.Click
         ' Om knappen tilbake trykkes
         ' Gå tilbake til NyttPassord vindu. Selve programmet
-        ' Og gjør alle felter tomme (Setter feltene til )
+        ' Og gjør alle felter tomme (Setter feltene til "")
         NyttPassordVindu.DialogResult = DialogResult.Cancel
         Form1.txtBrukernavn.Text = ""
         Form1.txtPassord.Text = ""
